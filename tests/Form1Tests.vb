@@ -16,4 +16,20 @@ Public Class Form1Tests
             Assert.Equal(New Drawing.Rectangle(0, panel.Height, form.ClientSize.Width, form.ClientSize.Height - panel.Height), view.Bounds)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GoHandsTheTypedTextUnchangedToThePageView()
+        Using form As New web_browser.Form1()
+            form.Show()
+            Application.DoEvents()
+            Dim recorder As New NavigationRecorder(form.Controls("WebBrowserViewer"))
+            Dim panel = form.Controls("Panel1")
+            Dim go = CType(panel.Controls("ButtonGo"), Button)
+            panel.Controls("TextBoxAddress").Text = "  example.org/a b  "
+            go.PerformClick()
+            panel.Controls("TextBoxAddress").Text = ""
+            go.PerformClick()
+            Assert.Equal({"  example.org/a b  ", ""}, recorder.Addresses)
+        End Using
+    End Sub
 End Class

@@ -1,10 +1,5 @@
 ' Stands in for Mono's page engine (the webHost field of WebBrowserBase, a Mono.WebBrowser.IWebBrowser)
 ' and for its Navigation: keeps the address of each Navigation.Go and answers every other call with a default.
-Imports System.Reflection
-Imports System.Runtime.Remoting
-Imports System.Runtime.Remoting.Messaging
-Imports System.Runtime.Remoting.Proxies
-
 Public Class NavigationRecorder
     Inherits RealProxy
     Implements IRemotingTypeInfo

@@ -24,10 +24,11 @@ Public Class Form1Tests
             Application.DoEvents()
             Dim recorder As New NavigationRecorder(form.Controls("WebBrowserViewer"))
             Dim panel = form.Controls("Panel1")
+            Dim address = panel.Controls("TextBoxAddress")
             Dim go = CType(panel.Controls("ButtonGo"), Button)
-            panel.Controls("TextBoxAddress").Text = "  example.org/a b  "
+            address.Text = "  example.org/a b  "
             go.PerformClick()
-            panel.Controls("TextBoxAddress").Text = ""
+            address.Text = ""
             go.PerformClick()
             Assert.Equal({"  example.org/a b  ", ""}, recorder.Addresses)
         End Using
